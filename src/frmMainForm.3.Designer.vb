@@ -1,0 +1,67 @@
+Partial Class frmMainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuGotoNestTreatment As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGotoInitialActivityComments As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGotoTagNumbers As System.Windows.Forms.MenuItem
+    Private WithEvents lblAttachCopyOfTagForm As System.Windows.Forms.Label
+    Private WithEvents pnlNestPredation As System.Windows.Forms.Panel
+    Private WithEvents lblNestPredation As System.Windows.Forms.Label
+    Private WithEvents txtPredation1Eggs As System.Windows.Forms.TextBox
+    Friend WithEvents lblPredationEggs As System.Windows.Forms.Label
+    Friend WithEvents lblPredator As System.Windows.Forms.Label
+    Private WithEvents txtPredation1Dates As System.Windows.Forms.TextBox
+    Friend WithEvents lblPredationDate As System.Windows.Forms.Label
+    Friend WithEvents chkPredated As System.Windows.Forms.CheckBox
+    Friend WithEvents cboPredator1List As System.Windows.Forms.ComboBox
+    Friend WithEvents mnuGotoNestPredation As System.Windows.Forms.MenuItem
+    Friend WithEvents cboPredator3List As System.Windows.Forms.ComboBox
+    Private WithEvents txtPredation3Eggs As System.Windows.Forms.TextBox
+    Private WithEvents txtPredation3Dates As System.Windows.Forms.TextBox
+    Friend WithEvents cboPredator2List As System.Windows.Forms.ComboBox
+    Private WithEvents txtPredation2Eggs As System.Windows.Forms.TextBox
+    Private WithEvents txtPredation2Dates As System.Windows.Forms.TextBox
+    Friend WithEvents cboPredator4List As System.Windows.Forms.ComboBox
+    Private WithEvents txtPredation4Eggs As System.Windows.Forms.TextBox
+    Private WithEvents txtPredation4Dates As System.Windows.Forms.TextBox
+    Private WithEvents lblRootDamage As System.Windows.Forms.Label
+    Friend WithEvents lblRootDamageDate As System.Windows.Forms.Label
+    Friend WithEvents chkRootDamage As System.Windows.Forms.CheckBox
+    Friend WithEvents dtpRootDamageDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblRootDamageEggs As System.Windows.Forms.Label
+    Private WithEvents txtRootDamageEggs As System.Windows.Forms.TextBox
+    Friend WithEvents cboRootDamageEffectList As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRootDamageEffect As System.Windows.Forms.Label
+    Friend WithEvents lblObserver As System.Windows.Forms.Label
+    Private WithEvents pnlWaterDamage As System.Windows.Forms.Panel
+    Friend WithEvents chkVandalized As System.Windows.Forms.CheckBox
+    Private WithEvents txtNestWashedOutDates As System.Windows.Forms.TextBox
+    Private WithEvents txtStandingWaterDates As System.Windows.Forms.TextBox
+    Private WithEvents txtStakeLossDates As System.Windows.Forms.TextBox
+    Friend WithEvents chkNestWashedOver As System.Windows.Forms.CheckBox
+    Private WithEvents lblWaterDamage As System.Windows.Forms.Label
+    Private WithEvents txtNestWashedOverDates As System.Windows.Forms.TextBox
+    Friend WithEvents lblNestWashedOverDates As System.Windows.Forms.Label
+    Friend WithEvents chkStandingWater As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStakeLoss As System.Windows.Forms.CheckBox
+    Friend WithEvents lblVandalizedDates As System.Windows.Forms.Label
+    Friend WithEvents chkNestWashedOut As System.Windows.Forms.CheckBox
+    Private WithEvents txtTypeOfVandalism As System.Windows.Forms.TextBox
+    Friend WithEvents lblTypeOfVandalism As System.Windows.Forms.Label
+    Private WithEvents txtVandalizedDates As System.Windows.Forms.TextBox
+    Private WithEvents txtPoachedDates As System.Windows.Forms.TextBox
+    Friend WithEvents lblPoachedDates As System.Windows.Forms.Label
+    Friend WithEvents chkPoached As System.Windows.Forms.CheckBox
+    Private WithEvents pnlHumanDamage As System.Windows.Forms.Panel
+    Private WithEvents lblHumanDamage As System.Windows.Forms.Label
+    Friend WithEvents chkWereEggsRemoved As System.Windows.Forms.CheckBox
+    Friend WithEvents mnuGotoWaterDamage As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGotoHumanDamage As System.Windows.Forms.MenuItem
+    Friend WithEvents lblNestWashedOutDates As System.Windows.Forms.Label
+    Friend WithEvents lblStandingWaterDates As System.Windows.Forms.Label
+    Friend WithEvents lblStakeLossDates As System.Windows.Forms.Label
+    Private WithEvents pnlHatchExcavationDates As System.Windows.Forms.Panel
+    Private WithEvents lblHatchExcavationDates As System.Windows.Forms.Label
+    Friend WithEvents chkDisorientation As System.Windows.Forms.CheckBox
+
+End Class
