@@ -374,8 +374,8 @@ Partial Public Class frmMainForm
       Me.txtStakeB.Text = String.Empty
       Me.txtStakeC.Text = String.Empty
 
-      ' Both text boxes are loaded from NneAbandonedCavities.
-      Me.txtNneBodyPits.Text = oTempDataRecord.NneAbandonedCavities
+      ' Each text box is loaded from its own field.
+      Me.txtNneBodyPits.Text = oTempDataRecord.NneBodyPits
       Me.txtNneAbandonedCavities.Text = oTempDataRecord.NneAbandonedCavities
 
       ' Only the string "1" counts as set. The flags are checked in order, and the first one that

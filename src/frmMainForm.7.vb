@@ -564,7 +564,7 @@ Partial Public Class frmMainForm
     Private Sub ShowPanel(ByVal iSectionNumber As Integer)
         ' Every Panel directly inside pnlBackground is sized here, not just the one shown, so
         ' a panel shown later already fits the current visible desktop.
-        For Each oControl As Control In pnlBackground.Controls
+        For Each oControl As Control In New ArrayList(pnlBackground.Controls)
             If (TypeOf oControl Is Panel) Then
                 Dim oPanelControl As Panel = CType(oControl, Panel)
                 ' Each such panel's Tag must convert to an integer, and the panel whose Tag
@@ -667,7 +667,7 @@ Partial Public Class frmMainForm
     ''' indexes and the menu unchanged. The other panels are hidden and sized as in ShowPanel.
     ''' </summary>
     Private Sub ShowSummaryDetailPanel()
-        For Each oControl As Control In pnlBackground.Controls
+        For Each oControl As Control In New ArrayList(pnlBackground.Controls)
             If (TypeOf oControl Is Panel) Then
                 Dim oPanelControl As Panel = CType(oControl, Panel)
                 If (oPanelControl.Name = "pnlSummaryDetail") Then
