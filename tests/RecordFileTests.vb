@@ -1,0 +1,55 @@
+''' <summary>
+''' The record lists and their XML files.
+''' </summary>
+<TestFixture>
+Public Class RecordFileTests
+    Inherits FileTests
+
+    <Test>
+    Public Sub DataRecordListSavesAndLoadsEveryField()
+        Dim sFileName As String = FormDriver.FilePath("ManifestDataRecords.xml")
+        Dim oFirst As DataRecord = FormDriver.FullRecord()
+        Dim oSecond As DataRecord = FormDriver.NewRecord("N-2")
+        FormDriver.WriteRecords(oFirst, oSecond)
+
+        Dim oList As DataRecordList = FormDriver.ReadRecords()
+        Assert.AreEqual(2, oList.Count)
+        FormDriver.AssertSameRecord(oFirst, oList(0))
+        FormDriver.AssertSameRecord(oSecond, oList(1))
+        Assert.IsNull(oList(2))
+        Assert.IsNull(oList(-1))
+
+        oList.RemoveAt(1)
+        oList.RemoveAt(0)
+        oList.SaveDataRecordsToFile(sFileName)
+        Assert.IsFalse(File.Exists(sFileName))
+        oList.Add(oFirst)
+        oList.LoadDataRecordsFromFile(sFileName)
+        Assert.AreEqual(0, oList.Count)
+    End Sub
+
+    <Test>
+    Public Sub SummaryRecordListSavesAndLoadsEveryField()
+        Dim sFileName As String = FormDriver.FilePath("ManifestSummaryRecords.xml")
+        Dim oRecord As SummaryRecord = FormDriver.FullRecord()
+        Dim oList As New SummaryRecordList
+        oList.Add(oRecord)
+        oList.SaveSummaryRecordsToFile(sFileName)
+
+        oList.LoadSummaryRecordsFromFile(sFileName)
+        Assert.AreEqual(1, oList.Count)
+        For Each oProperty As PropertyInfo In GetType(SummaryRecord).GetProperties()
+            Assert.AreEqual(oProperty.GetValue(oRecord, Nothing), oProperty.GetValue(oList(0), Nothing), oProperty.Name)
+        Next
+        Assert.IsNull(oList(1))
+        Assert.IsNull(oList(-1))
+
+        oList.Clear()
+        oList.SaveSummaryRecordsToFile(sFileName)
+        Assert.IsFalse(File.Exists(sFileName))
+        oList.Add(oRecord)
+        oList.LoadSummaryRecordsFromFile(sFileName)
+        Assert.AreEqual(0, oList.Count)
+    End Sub
+
+End Class
