@@ -169,10 +169,10 @@ Public Class FormDriver
         "NestWashedOver=1;StakeLoss=1;StandingWater=1;NestWashedOut=1;Vandalized=1;Poached=1;WereEggsRemoved=1;" &
         "Disorientation=1;SandSampleTaken=1"
 
-    ''' <summary>Fails with the names of the fields in which two records differ.</summary>
-    Public Shared Sub AssertSameRecord(ByVal oExpected As DataRecord, ByVal oActual As DataRecord)
+    ''' <summary>Fails with the names of the fields, of the actual record's type, in which two records differ.</summary>
+    Public Shared Sub AssertSameRecord(ByVal oExpected As SummaryRecord, ByVal oActual As SummaryRecord)
         Dim oDifferent As New List(Of String)
-        For Each oProperty As PropertyInfo In GetType(DataRecord).GetProperties()
+        For Each oProperty As PropertyInfo In oActual.GetType().GetProperties()
             If Not Equals(oProperty.GetValue(oExpected, Nothing), oProperty.GetValue(oActual, Nothing)) Then
                 oDifferent.Add(String.Format("{0}: {1} <> {2}", oProperty.Name, oProperty.GetValue(oExpected, Nothing), oProperty.GetValue(oActual, Nothing)))
             End If

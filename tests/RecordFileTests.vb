@@ -38,9 +38,7 @@ Public Class RecordFileTests
 
         oList.LoadSummaryRecordsFromFile(sFileName)
         Assert.AreEqual(1, oList.Count)
-        For Each oProperty As PropertyInfo In GetType(SummaryRecord).GetProperties()
-            Assert.AreEqual(oProperty.GetValue(oRecord, Nothing), oProperty.GetValue(oList(0), Nothing), oProperty.Name)
-        Next
+        FormDriver.AssertSameRecord(oRecord, oList(0))
         Assert.IsNull(oList(1))
         Assert.IsNull(oList(-1))
 
