@@ -98,170 +98,172 @@ Public Sub LoadDataRecordsFromFile(ByVal sDataRecordsFileName As String)
 
   If File.Exists(sDataRecordsFileName) Then
     Dim oXmlReader As XmlTextReader = New XmlTextReader(sDataRecordsFileName)
-    ' Clearing the resolver stops the reader from fetching external resources such as a DTD or
-    ' external entities named in the file.
-    oXmlReader.XmlResolver = Nothing
-    ' This keeps the indentation written by SaveDataRecordsToFile from turning into whitespace
-    ' nodes between the field elements.
-    oXmlReader.WhitespaceHandling = WhitespaceHandling.None
-    ' This skips the XML declaration and any leading non-content nodes so the loop starts at the
-    ' root element.
-    oXmlReader.MoveToContent()
+    Try
+      ' Clearing the resolver stops the reader from fetching external resources such as a DTD or
+      ' external entities named in the file.
+      oXmlReader.XmlResolver = Nothing
+      ' This keeps the indentation written by SaveDataRecordsToFile from turning into whitespace
+      ' nodes between the field elements.
+      oXmlReader.WhitespaceHandling = WhitespaceHandling.None
+      ' This skips the XML declaration and any leading non-content nodes so the loop starts at the
+      ' root element.
+      oXmlReader.MoveToContent()
 
-    ' Parse the XML until the end of file is reached.
-    Do While Not oXmlReader.EOF()
-      ' The attribute has to be read here, before Read() moves into the children, because
-      ' GetAttribute only sees the attributes of the node the reader sits on. A missing
-      ' nest_fc_number attribute gives Nothing. Record elements are matched at any depth, and the
-      ' root names are not checked.
-      If oXmlReader.Name = "record" AndAlso oXmlReader.IsStartElement Then
-        'Setup new object and fill
-        oDataRecord = New DataRecord
-        oDataRecord.NestFcNumber = oXmlReader.GetAttribute("nest_fc_number")
+      ' Parse the XML until the end of file is reached.
+      Do While Not oXmlReader.EOF()
+        ' The attribute has to be read here, before Read() moves into the children, because
+        ' GetAttribute only sees the attributes of the node the reader sits on. A missing
+        ' nest_fc_number attribute gives Nothing. Record elements are matched at any depth, and the
+        ' root names are not checked.
+        If oXmlReader.Name = "record" AndAlso oXmlReader.IsStartElement Then
+          'Setup new object and fill
+          oDataRecord = New DataRecord
+          oDataRecord.NestFcNumber = oXmlReader.GetAttribute("nest_fc_number")
 
-        ' Read the start of the of object.
-        oXmlReader.Read()
-
-        ' This reads one field element per pass until the record's closing tag ends the record.
-        Do While Not oXmlReader.EOF()
-          If oXmlReader.IsStartElement Then
-            ' Tag names are trimmed and lower-cased, so the Case labels below must stay lower
-            ' case. Tags with no matching Case are read and dropped, and fields whose tag is
-            ' absent keep whatever the new DataRecord starts with.
-            s = oXmlReader.Name.Trim.ToLower
-            ' ReadString returns the element's text content and leaves the reader at the end of
-            ' that element, ready for the Read() below.
-            sValue = oXmlReader.ReadString()
-
-            Select Case s
-              Case "observation_date" : oDataRecord.ObservationDate = sValue
-              Case "observer" : oDataRecord.Observer = sValue
-              Case "observation_key" : oDataRecord.ObservationKey = sValue
-              Case "zone" : oDataRecord.Zone = sValue
-              Case "species" : oDataRecord.Species = sValue
-              Case "address" : oDataRecord.Address = sValue
-              Case "condo_resort_park_name" : oDataRecord.CondoResortParkName = sValue
-              Case "dnr_monument_number" : oDataRecord.DnrMonumentNumber = sValue
-              Case "feet_south" : oDataRecord.FeetSouth = sValue
-              Case "latitude" : oDataRecord.Latitude = sValue
-              Case "longitude" : oDataRecord.Longitude = sValue
-              Case "nne_false_crawl" : oDataRecord.NneFalseCrawl = sValue
-              Case "nne_body_pits" : oDataRecord.NneBodyPits = sValue
-              Case "nne_abandoned_cavities" : oDataRecord.NneAbandonedCavities = sValue
-              Case "not_verified_nest" : oDataRecord.NotVerifiedNest = sValue
-              Case "verified_nest" : oDataRecord.VerifiedNest = sValue
-              Case "initial_surface_to_eggs" : oDataRecord.InitialSurfaceToEggs = sValue
-              Case "triangulated" : oDataRecord.Triangulated = sValue
-              Case "stake_a" : oDataRecord.StakeA = sValue
-              Case "stake_b" : oDataRecord.StakeB = sValue
-              Case "stake_c" : oDataRecord.StakeC = sValue
-              Case "relocated" : oDataRecord.Relocated = sValue
-              Case "relocation_date" : oDataRecord.RelocationDate = sValue
-              Case "new_location" : oDataRecord.NewLocation = sValue
-              Case "relocated_latitude" : oDataRecord.RelocatedLatitude = sValue
-              Case "relocated_longitude" : oDataRecord.RelocatedLongitude = sValue
-              Case "number_eggs_relocated" : oDataRecord.NumberEggsRelocated = sValue
-              Case "number_eggs_destroyed" : oDataRecord.NumberEggsDestroyed = sValue
-              Case "relocation_mean_high_water" : oDataRecord.RelocationMeanHighWater = sValue
-              Case "relocation_predation" : oDataRecord.RelocationPredation = sValue
-              Case "relocation_washing_out" : oDataRecord.RelocationWashingOut = sValue
-              Case "beach_category" : oDataRecord.BeachCategory = sValue
-              Case "obstructions" : oDataRecord.Obstructions = sValue
-              Case "escarpment_type" : oDataRecord.EscarpmentType = sValue
-              Case "escarpment_crawled_over" : oDataRecord.EscarpmentCrawledOver = sValue
-              Case "escarpment_height" : oDataRecord.EscarpmentHeight = sValue
-              Case "escarpment_length" : oDataRecord.EscarpmentLength = sValue
-              Case "distance_from_mhw" : oDataRecord.DistanceFromMhw = sValue
-              Case "distance_from_barrier" : oDataRecord.DistanceFromBarrier = sValue
-              Case "caged" : oDataRecord.Caged = sValue
-              Case "caged_date" : oDataRecord.CagedDate = sValue
-              Case "cage_type" : oDataRecord.CageType = sValue
-              Case "when_caged" : oDataRecord.WhenCaged = sValue
-              Case "initial_treatment" : oDataRecord.InitialTreatment = sValue
-              Case "final_treatment" : oDataRecord.FinalTreatment = sValue
-              Case "initial_activity_comments" : oDataRecord.InitialActivityComments = sValue
-              Case "left_front_flipper_tag_number" : oDataRecord.LeftFrontFlipperTagNumber = sValue
-              Case "right_front_flipper_tag_number" : oDataRecord.RightFrontFlipperTagNumber = sValue
-              Case "pit_tag_number" : oDataRecord.PitTagNumber = sValue
-              Case "turtle_number" : oDataRecord.TurtleNumber = sValue
-              Case "predated" : oDataRecord.Predated = sValue
-              Case "predation_1_dates" : oDataRecord.Predation1Dates = sValue
-              Case "predator_1" : oDataRecord.Predator1 = sValue
-              Case "predation_1_eggs" : oDataRecord.Predation1Eggs = sValue
-              Case "predation_2_dates" : oDataRecord.Predation2Dates = sValue
-              Case "predator_2" : oDataRecord.Predator2 = sValue
-              Case "predation_2_eggs" : oDataRecord.Predation2Eggs = sValue
-              Case "predation_3_dates" : oDataRecord.Predation3Dates = sValue
-              Case "predator_3" : oDataRecord.Predator3 = sValue
-              Case "predation_3_eggs" : oDataRecord.Predation3Eggs = sValue
-              Case "predation_4_dates" : oDataRecord.Predation4Dates = sValue
-              Case "predator_4" : oDataRecord.Predator4 = sValue
-              Case "predation_4_eggs" : oDataRecord.Predation4Eggs = sValue
-              Case "root_damage" : oDataRecord.RootDamage = sValue
-              Case "root_damage_date" : oDataRecord.RootDamageDate = sValue
-              Case "root_damage_effect" : oDataRecord.RootDamageEffect = sValue
-              Case "root_damage_eggs" : oDataRecord.RootDamageEggs = sValue
-              Case "nest_washed_over" : oDataRecord.NestWashedOver = sValue
-              Case "nest_washed_over_dates" : oDataRecord.NestWashedOverDates = sValue
-              Case "stake_loss" : oDataRecord.StakeLoss = sValue
-              Case "stake_loss_dates" : oDataRecord.StakeLossDates = sValue
-              Case "standing_water" : oDataRecord.StandingWater = sValue
-              Case "standing_water_dates" : oDataRecord.StandingWaterDates = sValue
-              Case "nest_washed_out" : oDataRecord.NestWashedOut = sValue
-              Case "nest_washed_out_dates" : oDataRecord.NestWashedOutDates = sValue
-              Case "vandalized" : oDataRecord.Vandalized = sValue
-              Case "vandalized_dates" : oDataRecord.VandalizedDates = sValue
-              Case "type_of_vandalism" : oDataRecord.TypeOfVandalism = sValue
-              Case "poached" : oDataRecord.Poached = sValue
-              Case "poached_dates" : oDataRecord.PoachedDates = sValue
-              Case "were_eggs_removed" : oDataRecord.WereEggsRemoved = sValue
-              Case "drop_date" : oDataRecord.DropDate = sValue
-              Case "hatch_date" : oDataRecord.HatchDate = sValue
-              Case "additional_hatch_dates" : oDataRecord.AdditionalHatchDates = sValue
-              Case "disorientation" : oDataRecord.Disorientation = sValue
-              Case "disorientation_dates" : oDataRecord.DisorientationDates = sValue
-              Case "excavation_date" : oDataRecord.ExcavationDate = sValue
-              Case "excavated_by" : oDataRecord.ExcavatedBy = sValue
-              Case "surface_to_eggs" : oDataRecord.SurfaceToEggs = sValue
-              Case "surface_to_bottom" : oDataRecord.SurfaceToBottom = sValue
-              Case "cavity_width" : oDataRecord.CavityWidth = sValue
-              Case "sand_sample_taken" : oDataRecord.SandSampleTaken = sValue
-              Case "live_in_nest" : oDataRecord.LiveInNest = sValue
-              Case "dead_in_nest" : oDataRecord.DeadInNest = sValue
-              Case "hatched_shells" : oDataRecord.HatchedShells = sValue
-              Case "live_pipped" : oDataRecord.LivePipped = sValue
-              Case "dead_pipped" : oDataRecord.DeadPipped = sValue
-              Case "unhatched" : oDataRecord.Unhatched = sValue
-              Case "eggs_destroyed" : oDataRecord.EggsDestroyed = sValue
-              Case "total_eggs" : oDataRecord.TotalEggs = sValue
-              Case "yolkless_eggs" : oDataRecord.YolklessEggs = sValue
-              Case "overall_comments" : oDataRecord.OverallComments = sValue
-            End Select
-          Else
-            ' A record is added only when a non-start node is reached, which is normally the
-            ' closing record tag. If the file ends before that tag, the record being filled is
-            ' never added.
-            moDataRecordList.Add(oDataRecord)
-            ' This steps past the closing record tag so the outer loop starts on the node after
-            ' this record.
-            oXmlReader.Read()
-            Exit Do
-          End If
-
-          ' This moves past the field's end tag to the next field or to the closing record tag.
+          ' Read the start of the of object.
           oXmlReader.Read()
-        Loop
-      Else
-        ' Nodes that are not a record start are stepped over one at a time until a record or the
-        ' end of the file.
-        oXmlReader.Read()
-      End If
-    Loop
 
-    ' Closing releases the file handle, so SaveDataRecordsToFile can later delete and rewrite the
-    ' same file.
-    oXmlReader.Close()
-    oXmlReader = Nothing
+          ' This reads one field element per pass until the record's closing tag ends the record.
+          Do While Not oXmlReader.EOF()
+            If oXmlReader.IsStartElement Then
+              ' Tag names are trimmed and lower-cased, so the Case labels below must stay lower
+              ' case. Tags with no matching Case are read and dropped, and fields whose tag is
+              ' absent keep whatever the new DataRecord starts with.
+              s = oXmlReader.Name.Trim.ToLower
+              ' ReadString returns the element's text content and leaves the reader at the end of
+              ' that element, ready for the Read() below.
+              sValue = oXmlReader.ReadString()
+
+              Select Case s
+                Case "observation_date" : oDataRecord.ObservationDate = sValue
+                Case "observer" : oDataRecord.Observer = sValue
+                Case "observation_key" : oDataRecord.ObservationKey = sValue
+                Case "zone" : oDataRecord.Zone = sValue
+                Case "species" : oDataRecord.Species = sValue
+                Case "address" : oDataRecord.Address = sValue
+                Case "condo_resort_park_name" : oDataRecord.CondoResortParkName = sValue
+                Case "dnr_monument_number" : oDataRecord.DnrMonumentNumber = sValue
+                Case "feet_south" : oDataRecord.FeetSouth = sValue
+                Case "latitude" : oDataRecord.Latitude = sValue
+                Case "longitude" : oDataRecord.Longitude = sValue
+                Case "nne_false_crawl" : oDataRecord.NneFalseCrawl = sValue
+                Case "nne_body_pits" : oDataRecord.NneBodyPits = sValue
+                Case "nne_abandoned_cavities" : oDataRecord.NneAbandonedCavities = sValue
+                Case "not_verified_nest" : oDataRecord.NotVerifiedNest = sValue
+                Case "verified_nest" : oDataRecord.VerifiedNest = sValue
+                Case "initial_surface_to_eggs" : oDataRecord.InitialSurfaceToEggs = sValue
+                Case "triangulated" : oDataRecord.Triangulated = sValue
+                Case "stake_a" : oDataRecord.StakeA = sValue
+                Case "stake_b" : oDataRecord.StakeB = sValue
+                Case "stake_c" : oDataRecord.StakeC = sValue
+                Case "relocated" : oDataRecord.Relocated = sValue
+                Case "relocation_date" : oDataRecord.RelocationDate = sValue
+                Case "new_location" : oDataRecord.NewLocation = sValue
+                Case "relocated_latitude" : oDataRecord.RelocatedLatitude = sValue
+                Case "relocated_longitude" : oDataRecord.RelocatedLongitude = sValue
+                Case "number_eggs_relocated" : oDataRecord.NumberEggsRelocated = sValue
+                Case "number_eggs_destroyed" : oDataRecord.NumberEggsDestroyed = sValue
+                Case "relocation_mean_high_water" : oDataRecord.RelocationMeanHighWater = sValue
+                Case "relocation_predation" : oDataRecord.RelocationPredation = sValue
+                Case "relocation_washing_out" : oDataRecord.RelocationWashingOut = sValue
+                Case "beach_category" : oDataRecord.BeachCategory = sValue
+                Case "obstructions" : oDataRecord.Obstructions = sValue
+                Case "escarpment_type" : oDataRecord.EscarpmentType = sValue
+                Case "escarpment_crawled_over" : oDataRecord.EscarpmentCrawledOver = sValue
+                Case "escarpment_height" : oDataRecord.EscarpmentHeight = sValue
+                Case "escarpment_length" : oDataRecord.EscarpmentLength = sValue
+                Case "distance_from_mhw" : oDataRecord.DistanceFromMhw = sValue
+                Case "distance_from_barrier" : oDataRecord.DistanceFromBarrier = sValue
+                Case "caged" : oDataRecord.Caged = sValue
+                Case "caged_date" : oDataRecord.CagedDate = sValue
+                Case "cage_type" : oDataRecord.CageType = sValue
+                Case "when_caged" : oDataRecord.WhenCaged = sValue
+                Case "initial_treatment" : oDataRecord.InitialTreatment = sValue
+                Case "final_treatment" : oDataRecord.FinalTreatment = sValue
+                Case "initial_activity_comments" : oDataRecord.InitialActivityComments = sValue
+                Case "left_front_flipper_tag_number" : oDataRecord.LeftFrontFlipperTagNumber = sValue
+                Case "right_front_flipper_tag_number" : oDataRecord.RightFrontFlipperTagNumber = sValue
+                Case "pit_tag_number" : oDataRecord.PitTagNumber = sValue
+                Case "turtle_number" : oDataRecord.TurtleNumber = sValue
+                Case "predated" : oDataRecord.Predated = sValue
+                Case "predation_1_dates" : oDataRecord.Predation1Dates = sValue
+                Case "predator_1" : oDataRecord.Predator1 = sValue
+                Case "predation_1_eggs" : oDataRecord.Predation1Eggs = sValue
+                Case "predation_2_dates" : oDataRecord.Predation2Dates = sValue
+                Case "predator_2" : oDataRecord.Predator2 = sValue
+                Case "predation_2_eggs" : oDataRecord.Predation2Eggs = sValue
+                Case "predation_3_dates" : oDataRecord.Predation3Dates = sValue
+                Case "predator_3" : oDataRecord.Predator3 = sValue
+                Case "predation_3_eggs" : oDataRecord.Predation3Eggs = sValue
+                Case "predation_4_dates" : oDataRecord.Predation4Dates = sValue
+                Case "predator_4" : oDataRecord.Predator4 = sValue
+                Case "predation_4_eggs" : oDataRecord.Predation4Eggs = sValue
+                Case "root_damage" : oDataRecord.RootDamage = sValue
+                Case "root_damage_date" : oDataRecord.RootDamageDate = sValue
+                Case "root_damage_effect" : oDataRecord.RootDamageEffect = sValue
+                Case "root_damage_eggs" : oDataRecord.RootDamageEggs = sValue
+                Case "nest_washed_over" : oDataRecord.NestWashedOver = sValue
+                Case "nest_washed_over_dates" : oDataRecord.NestWashedOverDates = sValue
+                Case "stake_loss" : oDataRecord.StakeLoss = sValue
+                Case "stake_loss_dates" : oDataRecord.StakeLossDates = sValue
+                Case "standing_water" : oDataRecord.StandingWater = sValue
+                Case "standing_water_dates" : oDataRecord.StandingWaterDates = sValue
+                Case "nest_washed_out" : oDataRecord.NestWashedOut = sValue
+                Case "nest_washed_out_dates" : oDataRecord.NestWashedOutDates = sValue
+                Case "vandalized" : oDataRecord.Vandalized = sValue
+                Case "vandalized_dates" : oDataRecord.VandalizedDates = sValue
+                Case "type_of_vandalism" : oDataRecord.TypeOfVandalism = sValue
+                Case "poached" : oDataRecord.Poached = sValue
+                Case "poached_dates" : oDataRecord.PoachedDates = sValue
+                Case "were_eggs_removed" : oDataRecord.WereEggsRemoved = sValue
+                Case "drop_date" : oDataRecord.DropDate = sValue
+                Case "hatch_date" : oDataRecord.HatchDate = sValue
+                Case "additional_hatch_dates" : oDataRecord.AdditionalHatchDates = sValue
+                Case "disorientation" : oDataRecord.Disorientation = sValue
+                Case "disorientation_dates" : oDataRecord.DisorientationDates = sValue
+                Case "excavation_date" : oDataRecord.ExcavationDate = sValue
+                Case "excavated_by" : oDataRecord.ExcavatedBy = sValue
+                Case "surface_to_eggs" : oDataRecord.SurfaceToEggs = sValue
+                Case "surface_to_bottom" : oDataRecord.SurfaceToBottom = sValue
+                Case "cavity_width" : oDataRecord.CavityWidth = sValue
+                Case "sand_sample_taken" : oDataRecord.SandSampleTaken = sValue
+                Case "live_in_nest" : oDataRecord.LiveInNest = sValue
+                Case "dead_in_nest" : oDataRecord.DeadInNest = sValue
+                Case "hatched_shells" : oDataRecord.HatchedShells = sValue
+                Case "live_pipped" : oDataRecord.LivePipped = sValue
+                Case "dead_pipped" : oDataRecord.DeadPipped = sValue
+                Case "unhatched" : oDataRecord.Unhatched = sValue
+                Case "eggs_destroyed" : oDataRecord.EggsDestroyed = sValue
+                Case "total_eggs" : oDataRecord.TotalEggs = sValue
+                Case "yolkless_eggs" : oDataRecord.YolklessEggs = sValue
+                Case "overall_comments" : oDataRecord.OverallComments = sValue
+              End Select
+            Else
+              ' A record is added only when a non-start node is reached, which is normally the
+              ' closing record tag. If the file ends before that tag, the record being filled is
+              ' never added.
+              moDataRecordList.Add(oDataRecord)
+              ' This steps past the closing record tag so the outer loop starts on the node after
+              ' this record.
+              oXmlReader.Read()
+              Exit Do
+            End If
+
+            ' This moves past the field's end tag to the next field or to the closing record tag.
+            oXmlReader.Read()
+          Loop
+        Else
+          ' Nodes that are not a record start are stepped over one at a time until a record or the
+          ' end of the file.
+          oXmlReader.Read()
+        End If
+      Loop
+    Finally
+      ' Closing releases the file handle, also when a malformed file throws, so SaveDataRecordsToFile
+      ' can later delete and rewrite the same file.
+      oXmlReader.Close()
+      oXmlReader = Nothing
+    End Try
   End If
 End Sub
 
@@ -272,11 +274,11 @@ Public Sub SaveDataRecordsToFile(ByVal sDataRecordsFileName As String)
     File.Delete(sDataRecordsFileName)
   End If
 
-  ' An empty list leaves no file at all after the delete above. Loading a missing file yields an
-  ' empty list, so an empty list survives a save and load.
-  If (moDataRecordList.Count > 0) Then
+  ' An empty list, or one set to Nothing, leaves no file at all after the delete above. Loading a
+  ' missing file yields an empty list, so an empty list survives a save and load.
+  If (Count > 0) Then
     ' Create an XmlTextWriter object to write XML to a file.
-    Dim oXmlWriter As XmlTextWriter = New XmlTextWriter(sDataRecordsFileName, Encoding.Default)
+    Dim oXmlWriter As XmlTextWriter = New XmlTextWriter(sDataRecordsFileName, Encoding.UTF8)
     ' Set the Formatting property so that the 
     ' XmlTextWriter indents the document.
     oXmlWriter.Formatting = Formatting.Indented

@@ -101,78 +101,80 @@ Public Class SummaryRecordList
         If File.Exists(sSummaryRecordsFileName) Then
             'Read the existing xml file
             xmlFile = New XmlTextReader(sSummaryRecordsFileName)
+            Try
+                'Do not resolve external entities
+                xmlFile.XmlResolver = Nothing
 
-            'Do not resolve external entities
-            xmlFile.XmlResolver = Nothing
+                'Ignore all whitespace
+                xmlFile.WhitespaceHandling = WhitespaceHandling.None
 
-            'Ignore all whitespace
-            xmlFile.WhitespaceHandling = WhitespaceHandling.None
+                'Move the point to the first nest record child node
+                xmlFile.MoveToContent()
 
-            'Move the point to the first nest record child node
-            xmlFile.MoveToContent()
+                'Loop through the nest record child nodes
+                Do While Not xmlFile.EOF
+                    'Examine each node and create a record for each found
+                    If xmlFile.Name = "record" AndAlso xmlFile.IsStartElement Then
+                        ' Starts with today's date from the constructor until an observation_date
+                        ' element overwrites it.
+                        oSummaryRecord = New SummaryRecord
 
-            'Loop through the nest record child nodes
-            Do While Not xmlFile.EOF
-                'Examine each node and create a record for each found
-                If xmlFile.Name = "record" AndAlso xmlFile.IsStartElement Then
-                    ' Starts with today's date from the constructor until an observation_date
-                    ' element overwrites it.
-                    oSummaryRecord = New SummaryRecord
+                        ' GetAttribute returns Nothing when the attribute is absent, so the number
+                        ' can be Nothing.
+                        oSummaryRecord.NestFcNumber = xmlFile.GetAttribute("nest_fc_number")
 
-                    ' GetAttribute returns Nothing when the attribute is absent, so the number
-                    ' can be Nothing.
-                    oSummaryRecord.NestFcNumber = xmlFile.GetAttribute("nest_fc_number")
+                        ' Steps past the record start tag onto its first child.
+                        xmlFile.Read()
+                        Do While Not xmlFile.EOF
+                            ' Is this an opening tag?
+                            If xmlFile.IsStartElement Then
+                                ' Names are trimmed and lower-cased before matching. Unknown child
+                                ' elements are read and then ignored.
+                                sElementName = xmlFile.Name.Trim.ToLower
+                                sElementValue = xmlFile.ReadString
 
-                    ' Steps past the record start tag onto its first child.
-                    xmlFile.Read()
-                    Do While Not xmlFile.EOF
-                        ' Is this an opening tag?
-                        If xmlFile.IsStartElement Then
-                            ' Names are trimmed and lower-cased before matching. Unknown child
-                            ' elements are read and then ignored.
-                            sElementName = xmlFile.Name.Trim.ToLower
-                            sElementValue = xmlFile.ReadString
+                                Select Case sElementName
+                                    Case "observation_date" : oSummaryRecord.ObservationDate = sElementValue
+                                    Case "observer" : oSummaryRecord.Observer = sElementValue
+                                    Case "observation_key" : oSummaryRecord.ObservationKey = sElementValue
+                                    Case "zone" : oSummaryRecord.Zone = sElementValue
+                                    Case "species" : oSummaryRecord.Species = sElementValue
+                                    Case "address" : oSummaryRecord.Address = sElementValue
+                                    Case "condo_resort_park_name" : oSummaryRecord.CondoResortParkName = sElementValue
+                                    Case "dnr_monument_number" : oSummaryRecord.DnrMonumentNumber = sElementValue
+                                    Case "feet_south" : oSummaryRecord.FeetSouth = sElementValue
+                                    Case "latitude" : oSummaryRecord.Latitude = sElementValue
+                                    Case "longitude" : oSummaryRecord.Longitude = sElementValue
+                                    Case "nne_false_crawl" : oSummaryRecord.NneFalseCrawl = sElementValue
+                                    Case "nne_body_pits" : oSummaryRecord.NneBodyPits = sElementValue
+                                    Case "nne_abandoned_cavities" : oSummaryRecord.NneAbandonedCavities = sElementValue
+                                    Case "not_verified_nest" : oSummaryRecord.NotVerifiedNest = sElementValue
+                                    Case "verified_nest" : oSummaryRecord.VerifiedNest = sElementValue
+                                    Case "initial_surface_to_eggs" : oSummaryRecord.InitialSurfaceToEggs = sElementValue
+                                    Case "triangulated" : oSummaryRecord.Triangulated = sElementValue
+                                    Case "stake_a" : oSummaryRecord.StakeA = sElementValue
+                                    Case "stake_b" : oSummaryRecord.StakeB = sElementValue
+                                    Case "stake_c" : oSummaryRecord.StakeC = sElementValue
+                                End Select
+                                xmlFile.Read()
+                            Else
+                                'An end tag
+                                moSummaryRecordList.Add(oSummaryRecord)
+                                xmlFile.Read()
+                                Exit Do
+                            End If
+                        Loop
 
-                            Select Case sElementName
-                                Case "observation_date" : oSummaryRecord.ObservationDate = sElementValue
-                                Case "observer" : oSummaryRecord.Observer = sElementValue
-                                Case "observation_key" : oSummaryRecord.ObservationKey = sElementValue
-                                Case "zone" : oSummaryRecord.Zone = sElementValue
-                                Case "species" : oSummaryRecord.Species = sElementValue
-                                Case "address" : oSummaryRecord.Address = sElementValue
-                                Case "condo_resort_park_name" : oSummaryRecord.CondoResortParkName = sElementValue
-                                Case "dnr_monument_number" : oSummaryRecord.DnrMonumentNumber = sElementValue
-                                Case "feet_south" : oSummaryRecord.FeetSouth = sElementValue
-                                Case "latitude" : oSummaryRecord.Latitude = sElementValue
-                                Case "longitude" : oSummaryRecord.Longitude = sElementValue
-                                Case "nne_false_crawl" : oSummaryRecord.NneFalseCrawl = sElementValue
-                                Case "nne_body_pits" : oSummaryRecord.NneBodyPits = sElementValue
-                                Case "nne_abandoned_cavities" : oSummaryRecord.NneAbandonedCavities = sElementValue
-                                Case "not_verified_nest" : oSummaryRecord.NotVerifiedNest = sElementValue
-                                Case "verified_nest" : oSummaryRecord.VerifiedNest = sElementValue
-                                Case "initial_surface_to_eggs" : oSummaryRecord.InitialSurfaceToEggs = sElementValue
-                                Case "triangulated" : oSummaryRecord.Triangulated = sElementValue
-                                Case "stake_a" : oSummaryRecord.StakeA = sElementValue
-                                Case "stake_b" : oSummaryRecord.StakeB = sElementValue
-                                Case "stake_c" : oSummaryRecord.StakeC = sElementValue
-                            End Select
-                            xmlFile.Read()
-                        Else
-                            'An end tag
-                            moSummaryRecordList.Add(oSummaryRecord)
-                            xmlFile.Read()
-                            Exit Do
-                        End If
-                    Loop
-
-                Else
-                    'Didn't find a nest record tag so move to the next node
-                    xmlFile.Read()
-                End If
-            Loop
-            'Close the xml file if it is open
-            xmlFile.Close()
-            xmlFile = Nothing
+                    Else
+                        'Didn't find a nest record tag so move to the next node
+                        xmlFile.Read()
+                    End If
+                Loop
+            Finally
+                'Close the xml file if it is open
+                xmlFile.Close()
+                xmlFile = Nothing
+            End Try
         End If
     End Sub
 
@@ -183,12 +185,12 @@ Public Class SummaryRecordList
         'Delete the xml file if it exists
         If File.Exists(sSummaryRecordsFileName) Then File.Delete(sSummaryRecordsFileName)
 
-        ' With no records, the old file is already deleted and none is written. A later load
-        ' then finds no file and yields an empty list. The file uses the system's default code
-        ' page.
-        If moSummaryRecordList.Count > 0 Then
-            'Create the xml file with the default encoding
-            xmlFile = New XmlTextWriter(sSummaryRecordsFileName, System.Text.Encoding.Default)
+        ' With no records, or a list set to Nothing, the old file is already deleted and none is
+        ' written. A later load then finds no file and yields an empty list. The file is UTF-8,
+        ' which the loader reads.
+        If Count > 0 Then
+            'Create the xml file in UTF-8
+            xmlFile = New XmlTextWriter(sSummaryRecordsFileName, System.Text.Encoding.UTF8)
 
             'Write the xml file
             xmlFile.Formatting = Formatting.Indented

@@ -10,6 +10,7 @@ Public Class RecordFileTests
         Dim sFileName As String = FormDriver.FilePath("ManifestDataRecords.xml")
         Dim oFirst As DataRecord = FormDriver.FullRecord()
         Dim oSecond As DataRecord = FormDriver.NewRecord("N-2")
+        oFirst.Address = "Calle Señora Nº 5"
         FormDriver.WriteRecords(oFirst, oSecond)
 
         Dim oList As DataRecordList = FormDriver.ReadRecords()
@@ -32,6 +33,7 @@ Public Class RecordFileTests
     Public Sub SummaryRecordListSavesAndLoadsEveryField()
         Dim sFileName As String = FormDriver.FilePath("ManifestSummaryRecords.xml")
         Dim oRecord As SummaryRecord = FormDriver.FullRecord()
+        oRecord.Observer = "Müller"
         Dim oList As New SummaryRecordList
         oList.Add(oRecord)
         oList.SaveSummaryRecordsToFile(sFileName)
