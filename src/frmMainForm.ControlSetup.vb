@@ -35,7 +35,7 @@ Partial Public Class frmMainForm
       Me.lblNewLat_Lon.Enabled = False
       Me.lbl27_2.Enabled = False
       Me.txtRelocatedLatitude.Enabled = False
-      Me.lbl28_2.Enabled = False
+      Me.lbl82_2.Enabled = False
       Me.txtRelocatedLongitude.Enabled = False
       Me.lblNumberEggsRelocated.Enabled = False
       Me.txtNumberEggsRelocated.Enabled = False

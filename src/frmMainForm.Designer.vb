@@ -227,7 +227,7 @@ Partial Class frmMainForm
         Me.pnlIfRelocated = New System.Windows.Forms.Panel()
         Me.picRelocationDateClear = New System.Windows.Forms.PictureBox()
         Me.txtRelocatedLongitude = New System.Windows.Forms.TextBox()
-        Me.lbl28_2 = New System.Windows.Forms.Label()
+        Me.lbl82_2 = New System.Windows.Forms.Label()
         Me.txtRelocatedLatitude = New System.Windows.Forms.TextBox()
         Me.lbl27_2 = New System.Windows.Forms.Label()
         Me.lblNewLat_Lon = New System.Windows.Forms.Label()
@@ -2311,7 +2311,7 @@ Partial Class frmMainForm
         Me.pnlIfRelocated.AutoScroll = True
         Me.pnlIfRelocated.Controls.Add(Me.picRelocationDateClear)
         Me.pnlIfRelocated.Controls.Add(Me.txtRelocatedLongitude)
-        Me.pnlIfRelocated.Controls.Add(Me.lbl28_2)
+        Me.pnlIfRelocated.Controls.Add(Me.lbl82_2)
         Me.pnlIfRelocated.Controls.Add(Me.txtRelocatedLatitude)
         Me.pnlIfRelocated.Controls.Add(Me.lbl27_2)
         Me.pnlIfRelocated.Controls.Add(Me.lblNewLat_Lon)
@@ -2348,12 +2348,12 @@ Partial Class frmMainForm
         Me.txtRelocatedLongitude.Size = New System.Drawing.Size(43, 21)
         Me.txtRelocatedLongitude.TabIndex = 4
         '
-        'lbl28_2
+        'lbl82_2
         '
-        Me.lbl28_2.Location = New System.Drawing.Point(156, 86)
-        Me.lbl28_2.Name = "lbl28_2"
-        Me.lbl28_2.Size = New System.Drawing.Size(29, 16)
-        Me.lbl28_2.Text = "-82."
+        Me.lbl82_2.Location = New System.Drawing.Point(156, 86)
+        Me.lbl82_2.Name = "lbl82_2"
+        Me.lbl82_2.Size = New System.Drawing.Size(29, 16)
+        Me.lbl82_2.Text = "-82."
         '
         'txtRelocatedLatitude
         '

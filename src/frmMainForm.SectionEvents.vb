@@ -31,7 +31,7 @@ Partial Public Class frmMainForm
         lblNewLat_Lon.Enabled = chkRelocated.Checked
         lbl27_2.Enabled = chkRelocated.Checked
         txtRelocatedLatitude.Enabled = chkRelocated.Checked
-        lbl28_2.Enabled = chkRelocated.Checked
+        lbl82_2.Enabled = chkRelocated.Checked
         txtRelocatedLongitude.Enabled = chkRelocated.Checked
         lblNumberEggsRelocated.Enabled = chkRelocated.Checked
         txtNumberEggsRelocated.Enabled = chkRelocated.Checked

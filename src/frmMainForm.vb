@@ -20,7 +20,7 @@ Partial Public Class frmMainForm
     Friend WithEvents txtNewLocation As System.Windows.Forms.TextBox
     Friend WithEvents lblNewLocation As System.Windows.Forms.Label
     Friend WithEvents lblReasonForRelocation As System.Windows.Forms.Label
-    Friend WithEvents lbl28_2 As System.Windows.Forms.Label
+    Friend WithEvents lbl82_2 As System.Windows.Forms.Label
     Friend WithEvents lbl27_2 As System.Windows.Forms.Label
     Friend WithEvents lblNewLat_Lon As System.Windows.Forms.Label
     Friend WithEvents lblEscarpmentLength As System.Windows.Forms.Label
