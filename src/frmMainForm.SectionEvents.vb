@@ -740,12 +740,11 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' Decides for one keystroke whether it may reach an integer field. Asc 8 is backspace,
-    ''' which must pass or typed digits could not be deleted. Signs and decimal points are
-    ''' refused.
+    ''' Decides for one keystroke whether it may reach an integer field. Backspace must pass,
+    ''' or typed digits could not be deleted. Signs and decimal points are refused.
     ''' </summary>
     Private Function IsIntegerChar(ByVal oChar As Char) As Boolean
-        Return (("0"c <= oChar AndAlso oChar <= "9"c) OrElse Asc(oChar) = 8)
+        Return (("0"c <= oChar AndAlso oChar <= "9"c) OrElse oChar = ControlChars.Back)
     End Function
 
     ''' <summary>
