@@ -179,7 +179,7 @@ Public Class SummaryRecordList
     End Sub
 
     Public Sub SaveSummaryRecordsToFile(ByVal sSummaryRecordsFileName As String)
-        Dim oSummaryRecord As Dalvovio.ManifestInHand.SummaryRecord
+        Dim oSummaryRecord As SummaryRecord
         Dim xmlFile As XmlTextWriter
 
         'Delete the xml file if it exists

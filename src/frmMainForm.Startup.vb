@@ -1,6 +1,5 @@
 Imports System.Windows.Forms
 Imports System.Environment
-Imports PrivoDex.dalvovio.utility
 Partial Public Class frmMainForm
     Inherits System.Windows.Forms.Form
 #Region " Windows Form Designer generated code "
