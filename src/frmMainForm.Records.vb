@@ -10,7 +10,7 @@ Imports System.Drawing.Color
 Partial Public Class frmMainForm
     Inherits System.Windows.Forms.Form
 
-#Region "Private Methods, Pt 1"
+#Region "Private Methods"
 
     ''' <summary>
     ''' Copies every screen field into the record at miCurrentDataRecordIndex. It does nothing when
