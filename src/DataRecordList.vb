@@ -89,7 +89,7 @@ End Sub
 ''' exist.
 ''' </summary>
 Public Sub LoadDataRecordsFromFile(ByVal sDataRecordsFileName As String)
-  Dim s As String = String.Empty
+  Dim sElementName As String = String.Empty
   Dim sValue As String = String.Empty
   Dim oDataRecord As DataRecord = Nothing
 
@@ -129,12 +129,12 @@ Public Sub LoadDataRecordsFromFile(ByVal sDataRecordsFileName As String)
               ' Tag names are trimmed and lower-cased, so the Case labels below must stay lower
               ' case. Tags with no matching Case are read and dropped, and fields whose tag is
               ' absent keep whatever the new DataRecord starts with.
-              s = oXmlReader.Name.Trim.ToLower
+              sElementName = oXmlReader.Name.Trim.ToLower
               ' ReadString returns the element's text content and leaves the reader at the end of
               ' that element, ready for the Read() below.
               sValue = oXmlReader.ReadString()
 
-              Select Case s
+              Select Case sElementName
                 Case "observation_date" : oDataRecord.ObservationDate = sValue
                 Case "observer" : oDataRecord.Observer = sValue
                 Case "observation_key" : oDataRecord.ObservationKey = sValue
